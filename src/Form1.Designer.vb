@@ -1,0 +1,350 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        Me.AxSkype1 = New AxSKYPE4COMLib.AxSkype()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.BtnCall = New System.Windows.Forms.Button()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.BtnSend = New System.Windows.Forms.Button()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.AxSkype2 = New AxSKYPE4COMLib.AxSkype()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HowToCallToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HowToMSGAContactToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HowToChangeStatusToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VersionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CopyrightCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Label3 = New System.Windows.Forms.Label()
+        CType(Me.AxSkype1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.AxSkype2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.MenuStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'AxSkype1
+        '
+        Me.AxSkype1.Enabled = True
+        Me.AxSkype1.Location = New System.Drawing.Point(573, 334)
+        Me.AxSkype1.Name = "AxSkype1"
+        Me.AxSkype1.OcxState = CType(resources.GetObject("AxSkype1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxSkype1.Size = New System.Drawing.Size(192, 192)
+        Me.AxSkype1.TabIndex = 0
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(79, 21)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(493, 20)
+        Me.TextBox1.TabIndex = 1
+        '
+        'BtnCall
+        '
+        Me.BtnCall.Location = New System.Drawing.Point(573, 21)
+        Me.BtnCall.Name = "BtnCall"
+        Me.BtnCall.Size = New System.Drawing.Size(75, 23)
+        Me.BtnCall.TabIndex = 2
+        Me.BtnCall.Text = "Call Contact"
+        Me.BtnCall.UseVisualStyleBackColor = True
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New System.Drawing.Point(79, 50)
+        Me.TextBox2.Multiline = True
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(493, 123)
+        Me.TextBox2.TabIndex = 3
+        '
+        'BtnSend
+        '
+        Me.BtnSend.Location = New System.Drawing.Point(79, 169)
+        Me.BtnSend.Name = "BtnSend"
+        Me.BtnSend.Size = New System.Drawing.Size(493, 23)
+        Me.BtnSend.TabIndex = 4
+        Me.BtnSend.Text = "Send Message"
+        Me.BtnSend.UseVisualStyleBackColor = True
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Button7)
+        Me.GroupBox1.Controls.Add(Me.Button6)
+        Me.GroupBox1.Controls.Add(Me.Button5)
+        Me.GroupBox1.Controls.Add(Me.Button4)
+        Me.GroupBox1.Controls.Add(Me.Button3)
+        Me.GroupBox1.Controls.Add(Me.Button2)
+        Me.GroupBox1.Controls.Add(Me.Button1)
+        Me.GroupBox1.Location = New System.Drawing.Point(7, 189)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(636, 207)
+        Me.GroupBox1.TabIndex = 5
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Status"
+        '
+        'Button7
+        '
+        Me.Button7.Location = New System.Drawing.Point(535, 9)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(95, 57)
+        Me.Button7.TabIndex = 7
+        Me.Button7.Text = "Close Skype"
+        Me.Button7.UseVisualStyleBackColor = True
+        '
+        'Button6
+        '
+        Me.Button6.Location = New System.Drawing.Point(535, 82)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(95, 57)
+        Me.Button6.TabIndex = 6
+        Me.Button6.Text = "Open Skype"
+        Me.Button6.UseVisualStyleBackColor = True
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(107, 82)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(95, 57)
+        Me.Button5.TabIndex = 5
+        Me.Button5.Text = "Offline"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'Button4
+        '
+        Me.Button4.BackgroundImage = My.Resources.Resources.skype_1_
+        Me.Button4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.Button4.Location = New System.Drawing.Point(6, 19)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(95, 57)
+        Me.Button4.TabIndex = 4
+        Me.Button4.Text = "                                                    Online"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(6, 82)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(95, 57)
+        Me.Button3.TabIndex = 3
+        Me.Button3.Text = "Away"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(6, 145)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(95, 57)
+        Me.Button2.TabIndex = 2
+        Me.Button2.Text = "Do Not Disturb"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(107, 19)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(95, 57)
+        Me.Button1.TabIndex = 1
+        Me.Button1.Text = "Invisible"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Location = New System.Drawing.Point(90, 397)
+        Me.TextBox3.Multiline = True
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(581, 27)
+        Me.TextBox3.TabIndex = 6
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(4, 400)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(80, 13)
+        Me.Label1.TabIndex = 7
+        Me.Label1.Text = "Mood Message"
+        '
+        'Button8
+        '
+        Me.Button8.Location = New System.Drawing.Point(7, 430)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Size = New System.Drawing.Size(95, 33)
+        Me.Button8.TabIndex = 8
+        Me.Button8.Text = "Update Mood"
+        Me.Button8.UseVisualStyleBackColor = True
+        '
+        'AxSkype2
+        '
+        Me.AxSkype2.Enabled = True
+        Me.AxSkype2.Location = New System.Drawing.Point(483, 493)
+        Me.AxSkype2.Name = "AxSkype2"
+        Me.AxSkype2.OcxState = CType(resources.GetObject("AxSkype2.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxSkype2.Size = New System.Drawing.Size(192, 192)
+        Me.AxSkype2.TabIndex = 9
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(-2, 24)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(75, 13)
+        Me.Label2.TabIndex = 10
+        Me.Label2.Text = "Contact Name"
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(660, 24)
+        Me.MenuStrip1.TabIndex = 11
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'AboutToolStripMenuItem
+        '
+        Me.AboutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VersionToolStripMenuItem, Me.CopyrightCToolStripMenuItem})
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
+        Me.AboutToolStripMenuItem.Text = "About"
+        '
+        'HelpToolStripMenuItem
+        '
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HowToCallToolStripMenuItem, Me.HowToMSGAContactToolStripMenuItem, Me.HowToChangeStatusToolStripMenuItem})
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpToolStripMenuItem.Text = "Help"
+        '
+        'HowToCallToolStripMenuItem
+        '
+        Me.HowToCallToolStripMenuItem.Name = "HowToCallToolStripMenuItem"
+        Me.HowToCallToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.HowToCallToolStripMenuItem.Text = "How To Call"
+        '
+        'HowToMSGAContactToolStripMenuItem
+        '
+        Me.HowToMSGAContactToolStripMenuItem.Name = "HowToMSGAContactToolStripMenuItem"
+        Me.HowToMSGAContactToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.HowToMSGAContactToolStripMenuItem.Text = "How To MSG A Contact"
+        '
+        'HowToChangeStatusToolStripMenuItem
+        '
+        Me.HowToChangeStatusToolStripMenuItem.Name = "HowToChangeStatusToolStripMenuItem"
+        Me.HowToChangeStatusToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.HowToChangeStatusToolStripMenuItem.Text = "How To Change Status"
+        '
+        'VersionToolStripMenuItem
+        '
+        Me.VersionToolStripMenuItem.Name = "VersionToolStripMenuItem"
+        Me.VersionToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.VersionToolStripMenuItem.Text = "Version"
+        '
+        'CopyrightCToolStripMenuItem
+        '
+        Me.CopyrightCToolStripMenuItem.Name = "CopyrightCToolStripMenuItem"
+        Me.CopyrightCToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.CopyrightCToolStripMenuItem.Text = "Copyright (C)"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(21, 102)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(52, 13)
+        Me.Label3.TabIndex = 12
+        Me.Label3.Text = "MSG Box"
+        '
+        'Form1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(660, 528)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.AxSkype2)
+        Me.Controls.Add(Me.Button8)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.TextBox3)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.BtnSend)
+        Me.Controls.Add(Me.TextBox2)
+        Me.Controls.Add(Me.BtnCall)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.AxSkype1)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.HelpButton = True
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.MaximizeBox = False
+        Me.Name = "Form1"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "MiniSkype"
+        CType(Me.AxSkype1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox1.ResumeLayout(False)
+        CType(Me.AxSkype2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents AxSkype1 As AxSKYPE4COMLib.AxSkype
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents BtnCall As System.Windows.Forms.Button
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents BtnSend As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents AxSkype2 As AxSKYPE4COMLib.AxSkype
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VersionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyrightCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HowToCallToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HowToMSGAContactToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HowToChangeStatusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+
+End Class
