@@ -3,11 +3,7 @@ Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handles BtnSend. Button2's own handler is Button2_Click_1, which sets
-    ''' Do Not Disturb.
-    ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSend.Click
+    Private Sub BtnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSend.Click
         ' TextBox1 is the contact box and TextBox2 the message body. Neither is checked before
         ' sending.
         AxSkype1.SendMessage(TextBox1.Text, TextBox2.Text)
@@ -41,7 +37,7 @@ Public Class Form1
         AxSkype1.CurrentUserStatus = SKYPE4COMLib.TUserStatus.cusAway
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         AxSkype1.CurrentUserStatus = SKYPE4COMLib.TUserStatus.cusDoNotDisturb
     End Sub
 
