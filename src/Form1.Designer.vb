@@ -29,16 +29,16 @@ Partial Class Form1
         Me.TextBox2 = New System.Windows.Forms.TextBox()
         Me.BtnSend = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.Button7 = New System.Windows.Forms.Button()
-        Me.Button6 = New System.Windows.Forms.Button()
-        Me.Button5 = New System.Windows.Forms.Button()
-        Me.Button4 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.BtnClose = New System.Windows.Forms.Button()
+        Me.BtnOpen = New System.Windows.Forms.Button()
+        Me.BtnOffline = New System.Windows.Forms.Button()
+        Me.BtnOnline = New System.Windows.Forms.Button()
+        Me.BtnAway = New System.Windows.Forms.Button()
+        Me.BtnDoNotDisturb = New System.Windows.Forms.Button()
+        Me.BtnInvisible = New System.Windows.Forms.Button()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Button8 = New System.Windows.Forms.Button()
+        Me.BtnUpdateMood = New System.Windows.Forms.Button()
         Me.AxSkype2 = New AxSKYPE4COMLib.AxSkype()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
@@ -100,13 +100,13 @@ Partial Class Form1
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.Button7)
-        Me.GroupBox1.Controls.Add(Me.Button6)
-        Me.GroupBox1.Controls.Add(Me.Button5)
-        Me.GroupBox1.Controls.Add(Me.Button4)
-        Me.GroupBox1.Controls.Add(Me.Button3)
-        Me.GroupBox1.Controls.Add(Me.Button2)
-        Me.GroupBox1.Controls.Add(Me.Button1)
+        Me.GroupBox1.Controls.Add(Me.BtnClose)
+        Me.GroupBox1.Controls.Add(Me.BtnOpen)
+        Me.GroupBox1.Controls.Add(Me.BtnOffline)
+        Me.GroupBox1.Controls.Add(Me.BtnOnline)
+        Me.GroupBox1.Controls.Add(Me.BtnAway)
+        Me.GroupBox1.Controls.Add(Me.BtnDoNotDisturb)
+        Me.GroupBox1.Controls.Add(Me.BtnInvisible)
         Me.GroupBox1.Location = New System.Drawing.Point(7, 189)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(636, 207)
@@ -114,70 +114,70 @@ Partial Class Form1
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Status"
         '
-        'Button7
+        'BtnClose
         '
-        Me.Button7.Location = New System.Drawing.Point(535, 9)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(95, 57)
-        Me.Button7.TabIndex = 7
-        Me.Button7.Text = "Close Skype"
-        Me.Button7.UseVisualStyleBackColor = True
+        Me.BtnClose.Location = New System.Drawing.Point(535, 9)
+        Me.BtnClose.Name = "BtnClose"
+        Me.BtnClose.Size = New System.Drawing.Size(95, 57)
+        Me.BtnClose.TabIndex = 7
+        Me.BtnClose.Text = "Close Skype"
+        Me.BtnClose.UseVisualStyleBackColor = True
         '
-        'Button6
+        'BtnOpen
         '
-        Me.Button6.Location = New System.Drawing.Point(535, 82)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(95, 57)
-        Me.Button6.TabIndex = 6
-        Me.Button6.Text = "Open Skype"
-        Me.Button6.UseVisualStyleBackColor = True
+        Me.BtnOpen.Location = New System.Drawing.Point(535, 82)
+        Me.BtnOpen.Name = "BtnOpen"
+        Me.BtnOpen.Size = New System.Drawing.Size(95, 57)
+        Me.BtnOpen.TabIndex = 6
+        Me.BtnOpen.Text = "Open Skype"
+        Me.BtnOpen.UseVisualStyleBackColor = True
         '
-        'Button5
+        'BtnOffline
         '
-        Me.Button5.Location = New System.Drawing.Point(107, 82)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(95, 57)
-        Me.Button5.TabIndex = 5
-        Me.Button5.Text = "Offline"
-        Me.Button5.UseVisualStyleBackColor = True
+        Me.BtnOffline.Location = New System.Drawing.Point(107, 82)
+        Me.BtnOffline.Name = "BtnOffline"
+        Me.BtnOffline.Size = New System.Drawing.Size(95, 57)
+        Me.BtnOffline.TabIndex = 5
+        Me.BtnOffline.Text = "Offline"
+        Me.BtnOffline.UseVisualStyleBackColor = True
         '
-        'Button4
+        'BtnOnline
         '
-        Me.Button4.BackgroundImage = My.Resources.Resources.skype_1_
-        Me.Button4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.Button4.Location = New System.Drawing.Point(6, 19)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(95, 57)
-        Me.Button4.TabIndex = 4
-        Me.Button4.Text = "                                                    Online"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.BtnOnline.BackgroundImage = My.Resources.Resources.skype_1_
+        Me.BtnOnline.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.BtnOnline.Location = New System.Drawing.Point(6, 19)
+        Me.BtnOnline.Name = "BtnOnline"
+        Me.BtnOnline.Size = New System.Drawing.Size(95, 57)
+        Me.BtnOnline.TabIndex = 4
+        Me.BtnOnline.Text = "                                                    Online"
+        Me.BtnOnline.UseVisualStyleBackColor = True
         '
-        'Button3
+        'BtnAway
         '
-        Me.Button3.Location = New System.Drawing.Point(6, 82)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(95, 57)
-        Me.Button3.TabIndex = 3
-        Me.Button3.Text = "Away"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.BtnAway.Location = New System.Drawing.Point(6, 82)
+        Me.BtnAway.Name = "BtnAway"
+        Me.BtnAway.Size = New System.Drawing.Size(95, 57)
+        Me.BtnAway.TabIndex = 3
+        Me.BtnAway.Text = "Away"
+        Me.BtnAway.UseVisualStyleBackColor = True
         '
-        'Button2
+        'BtnDoNotDisturb
         '
-        Me.Button2.Location = New System.Drawing.Point(6, 145)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(95, 57)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "Do Not Disturb"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.BtnDoNotDisturb.Location = New System.Drawing.Point(6, 145)
+        Me.BtnDoNotDisturb.Name = "BtnDoNotDisturb"
+        Me.BtnDoNotDisturb.Size = New System.Drawing.Size(95, 57)
+        Me.BtnDoNotDisturb.TabIndex = 2
+        Me.BtnDoNotDisturb.Text = "Do Not Disturb"
+        Me.BtnDoNotDisturb.UseVisualStyleBackColor = True
         '
-        'Button1
+        'BtnInvisible
         '
-        Me.Button1.Location = New System.Drawing.Point(107, 19)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(95, 57)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Invisible"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.BtnInvisible.Location = New System.Drawing.Point(107, 19)
+        Me.BtnInvisible.Name = "BtnInvisible"
+        Me.BtnInvisible.Size = New System.Drawing.Size(95, 57)
+        Me.BtnInvisible.TabIndex = 1
+        Me.BtnInvisible.Text = "Invisible"
+        Me.BtnInvisible.UseVisualStyleBackColor = True
         '
         'TextBox3
         '
@@ -196,14 +196,14 @@ Partial Class Form1
         Me.Label1.TabIndex = 7
         Me.Label1.Text = "Mood Message"
         '
-        'Button8
+        'BtnUpdateMood
         '
-        Me.Button8.Location = New System.Drawing.Point(7, 430)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(95, 33)
-        Me.Button8.TabIndex = 8
-        Me.Button8.Text = "Update Mood"
-        Me.Button8.UseVisualStyleBackColor = True
+        Me.BtnUpdateMood.Location = New System.Drawing.Point(7, 430)
+        Me.BtnUpdateMood.Name = "BtnUpdateMood"
+        Me.BtnUpdateMood.Size = New System.Drawing.Size(95, 33)
+        Me.BtnUpdateMood.TabIndex = 8
+        Me.BtnUpdateMood.Text = "Update Mood"
+        Me.BtnUpdateMood.UseVisualStyleBackColor = True
         '
         'AxSkype2
         '
@@ -293,7 +293,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.AxSkype2)
-        Me.Controls.Add(Me.Button8)
+        Me.Controls.Add(Me.BtnUpdateMood)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.TextBox3)
         Me.Controls.Add(Me.GroupBox1)
@@ -325,16 +325,16 @@ Partial Class Form1
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents BtnSend As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents Button7 As System.Windows.Forms.Button
-    Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents BtnClose As System.Windows.Forms.Button
+    Friend WithEvents BtnOpen As System.Windows.Forms.Button
+    Friend WithEvents BtnOffline As System.Windows.Forms.Button
+    Friend WithEvents BtnOnline As System.Windows.Forms.Button
+    Friend WithEvents BtnAway As System.Windows.Forms.Button
+    Friend WithEvents BtnDoNotDisturb As System.Windows.Forms.Button
+    Friend WithEvents BtnInvisible As System.Windows.Forms.Button
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents BtnUpdateMood As System.Windows.Forms.Button
     Friend WithEvents AxSkype2 As AxSKYPE4COMLib.AxSkype
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip

@@ -25,38 +25,31 @@ Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' Button numbers don't follow the status order: 4 is Online, 3 Away, 2 Do Not Disturb, 1
-    ''' Invisible and 5 Offline.
-    ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub BtnOnline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOnline.Click
         AxSkype1.CurrentUserStatus = SKYPE4COMLib.TUserStatus.cusOnline
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub BtnAway_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAway.Click
         AxSkype1.CurrentUserStatus = SKYPE4COMLib.TUserStatus.cusAway
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub BtnDoNotDisturb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDoNotDisturb.Click
         AxSkype1.CurrentUserStatus = SKYPE4COMLib.TUserStatus.cusDoNotDisturb
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub BtnInvisible_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnInvisible.Click
         AxSkype1.CurrentUserStatus = SKYPE4COMLib.TUserStatus.cusInvisible
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub BtnOffline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOffline.Click
         AxSkype1.CurrentUserStatus = SKYPE4COMLib.TUserStatus.cusOffline
     End Sub
 
-    ''' <summary>
-    ''' Button7 is labelled "Close Skype" and Button6 "Open Skype".
-    ''' </summary>
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         AxSkype1.Client.Shutdown()
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub BtnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOpen.Click
         AxSkype1.Client.Start(False, False)
     End Sub
 

@@ -59,11 +59,11 @@ Public Class Form1Tests
     Public Sub EachStatusButtonSetsItsOwnStatus()
         Run(Sub(form)
                 Dim client = CType(Find(form, "AxSkype1"), AxSKYPE4COMLib.AxSkype)
-                For Each pair In {Tuple.Create("Button5", SKYPE4COMLib.TUserStatus.cusOffline),
-                                  Tuple.Create("Button4", SKYPE4COMLib.TUserStatus.cusOnline),
-                                  Tuple.Create("Button3", SKYPE4COMLib.TUserStatus.cusAway),
-                                  Tuple.Create("Button2", SKYPE4COMLib.TUserStatus.cusDoNotDisturb),
-                                  Tuple.Create("Button1", SKYPE4COMLib.TUserStatus.cusInvisible)}
+                For Each pair In {Tuple.Create("BtnOffline", SKYPE4COMLib.TUserStatus.cusOffline),
+                                  Tuple.Create("BtnOnline", SKYPE4COMLib.TUserStatus.cusOnline),
+                                  Tuple.Create("BtnAway", SKYPE4COMLib.TUserStatus.cusAway),
+                                  Tuple.Create("BtnDoNotDisturb", SKYPE4COMLib.TUserStatus.cusDoNotDisturb),
+                                  Tuple.Create("BtnInvisible", SKYPE4COMLib.TUserStatus.cusInvisible)}
                     Click(form, pair.Item1)
                     Assert.Equal(pair.Item2, client.CurrentUserStatus)
                 Next
@@ -84,8 +84,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub OpenAndCloseStartAndShutDownTheClient()
         Dim output = Run(Sub(form)
-                             Click(form, "Button6")
-                             Click(form, "Button7")
+                             Click(form, "BtnOpen")
+                             Click(form, "BtnClose")
                          End Sub)
         Assert.Contains("Client start: False, False" & Environment.NewLine & "Client shutdown", output)
     End Sub
