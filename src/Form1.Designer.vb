@@ -24,9 +24,9 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.AxSkype1 = New AxSKYPE4COMLib.AxSkype()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.TxtContact = New System.Windows.Forms.TextBox()
         Me.BtnCall = New System.Windows.Forms.Button()
-        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.TxtMessage = New System.Windows.Forms.TextBox()
         Me.BtnSend = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.BtnClose = New System.Windows.Forms.Button()
@@ -36,7 +36,7 @@ Partial Class Form1
         Me.BtnAway = New System.Windows.Forms.Button()
         Me.BtnDoNotDisturb = New System.Windows.Forms.Button()
         Me.BtnInvisible = New System.Windows.Forms.Button()
-        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.TxtMood = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.BtnUpdateMood = New System.Windows.Forms.Button()
         Me.AxSkype2 = New AxSKYPE4COMLib.AxSkype()
@@ -65,12 +65,12 @@ Partial Class Form1
         Me.AxSkype1.Size = New System.Drawing.Size(192, 192)
         Me.AxSkype1.TabIndex = 0
         '
-        'TextBox1
+        'TxtContact
         '
-        Me.TextBox1.Location = New System.Drawing.Point(79, 21)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(493, 20)
-        Me.TextBox1.TabIndex = 1
+        Me.TxtContact.Location = New System.Drawing.Point(79, 21)
+        Me.TxtContact.Name = "TxtContact"
+        Me.TxtContact.Size = New System.Drawing.Size(493, 20)
+        Me.TxtContact.TabIndex = 1
         '
         'BtnCall
         '
@@ -81,13 +81,13 @@ Partial Class Form1
         Me.BtnCall.Text = "Call Contact"
         Me.BtnCall.UseVisualStyleBackColor = True
         '
-        'TextBox2
+        'TxtMessage
         '
-        Me.TextBox2.Location = New System.Drawing.Point(79, 50)
-        Me.TextBox2.Multiline = True
-        Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(493, 123)
-        Me.TextBox2.TabIndex = 3
+        Me.TxtMessage.Location = New System.Drawing.Point(79, 50)
+        Me.TxtMessage.Multiline = True
+        Me.TxtMessage.Name = "TxtMessage"
+        Me.TxtMessage.Size = New System.Drawing.Size(493, 123)
+        Me.TxtMessage.TabIndex = 3
         '
         'BtnSend
         '
@@ -179,13 +179,13 @@ Partial Class Form1
         Me.BtnInvisible.Text = "Invisible"
         Me.BtnInvisible.UseVisualStyleBackColor = True
         '
-        'TextBox3
+        'TxtMood
         '
-        Me.TextBox3.Location = New System.Drawing.Point(90, 397)
-        Me.TextBox3.Multiline = True
-        Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(581, 27)
-        Me.TextBox3.TabIndex = 6
+        Me.TxtMood.Location = New System.Drawing.Point(90, 397)
+        Me.TxtMood.Multiline = True
+        Me.TxtMood.Name = "TxtMood"
+        Me.TxtMood.Size = New System.Drawing.Size(581, 27)
+        Me.TxtMood.TabIndex = 6
         '
         'Label1
         '
@@ -295,12 +295,12 @@ Partial Class Form1
         Me.Controls.Add(Me.AxSkype2)
         Me.Controls.Add(Me.BtnUpdateMood)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.TextBox3)
+        Me.Controls.Add(Me.TxtMood)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.BtnSend)
-        Me.Controls.Add(Me.TextBox2)
+        Me.Controls.Add(Me.TxtMessage)
         Me.Controls.Add(Me.BtnCall)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.TxtContact)
         Me.Controls.Add(Me.AxSkype1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.HelpButton = True
@@ -320,9 +320,9 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents AxSkype1 As AxSKYPE4COMLib.AxSkype
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtContact As System.Windows.Forms.TextBox
     Friend WithEvents BtnCall As System.Windows.Forms.Button
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtMessage As System.Windows.Forms.TextBox
     Friend WithEvents BtnSend As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents BtnClose As System.Windows.Forms.Button
@@ -332,7 +332,7 @@ Partial Class Form1
     Friend WithEvents BtnAway As System.Windows.Forms.Button
     Friend WithEvents BtnDoNotDisturb As System.Windows.Forms.Button
     Friend WithEvents BtnInvisible As System.Windows.Forms.Button
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtMood As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents BtnUpdateMood As System.Windows.Forms.Button
     Friend WithEvents AxSkype2 As AxSKYPE4COMLib.AxSkype

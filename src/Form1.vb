@@ -4,24 +4,23 @@ Public Class Form1
     End Sub
 
     Private Sub BtnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSend.Click
-        ' TextBox1 is the contact box and TextBox2 the message body. Neither is checked before
-        ' sending.
-        AxSkype1.SendMessage(TextBox1.Text, TextBox2.Text)
+        ' Neither the contact nor the message is checked before sending.
+        AxSkype1.SendMessage(TxtContact.Text, TxtMessage.Text)
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
+    Private Sub TxtMood_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtMood.TextChanged
         ' This runs on every keystroke, so each edit is pushed to the profile, including clearing
         ' the box.
-        AxSkype1.CurrentUserProfile.MoodText = TextBox3.Text
+        AxSkype1.CurrentUserProfile.MoodText = TxtMood.Text
     End Sub
 
     Private Sub BtnCall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCall.Click
         ' This uses the same contact box as Send, so call and message always target the same
         ' contact.
-        AxSkype1.PlaceCall(TextBox1.Text)
+        AxSkype1.PlaceCall(TxtContact.Text)
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
+    Private Sub TxtMessage_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtMessage.TextChanged
 
     End Sub
 

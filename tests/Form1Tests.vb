@@ -39,8 +39,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub SendMessageSendsTheMessageBoxToTheContact()
         Dim output = Run(Sub(form)
-                             Find(form, "TextBox1").Text = "alice"
-                             Find(form, "TextBox2").Text = "hello there"
+                             Find(form, "TxtContact").Text = "alice"
+                             Find(form, "TxtMessage").Text = "hello there"
                              Click(form, "BtnSend")
                          End Sub)
         Assert.Contains("Message to alice: hello there", output)
@@ -49,7 +49,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub CallContactCallsTheContact()
         Dim output = Run(Sub(form)
-                             Find(form, "TextBox1").Text = "bob"
+                             Find(form, "TxtContact").Text = "bob"
                              Click(form, "BtnCall")
                          End Sub)
         Assert.Contains("Call to bob", output)
@@ -74,9 +74,9 @@ Public Class Form1Tests
     Public Sub MoodTextFollowsTheMoodBoxIncludingClearing()
         Run(Sub(form)
                 Dim client = CType(Find(form, "AxSkype1"), AxSKYPE4COMLib.AxSkype)
-                Find(form, "TextBox3").Text = "busy"
+                Find(form, "TxtMood").Text = "busy"
                 Assert.Equal("busy", client.CurrentUserProfile.MoodText)
-                Find(form, "TextBox3").Text = ""
+                Find(form, "TxtMood").Text = ""
                 Assert.Equal("", client.CurrentUserProfile.MoodText)
             End Sub)
     End Sub
